@@ -2,7 +2,7 @@ Partial Public Class frm_pkc_main
     Inherits System.Windows.Forms.Form
 
 #Region "--- Load ---"
-    Private Sub frm_pkc_main_Load(sender As Object, e As EventArgs)
+    Private Sub frm_pkc_main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '-------------
         bStartLoadFinished = False
         ' Keep the main window hidden while loading so that the intro dialog appears on its own;
@@ -138,7 +138,7 @@ Partial Public Class frm_pkc_main
 
     End Sub
 
-    Private Sub frm_pkc_main_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frm_pkc_main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         '------------
         sFName = sAppDataFolder + "\PKCalc\pkc.ini"
         Call Ini_Save(sFName)

@@ -522,7 +522,7 @@ Partial Public Class frm_pkc_main
         iRB_PFAnz = 1
         ' The bitmap is read from the gfx folder under the startup path. The Bitmap constructor
         ' throws if the file is missing.
-        PictureBox_PF1x.Image = New System.Drawing.Bitmap(Application.StartupPath & "\gfx\pf1x.bmp")
+        PictureBox_PF1x.Image = New System.Drawing.Bitmap(Application.StartupPath & "/gfx/pf1x.bmp")
 
         Call Berechnung()
 
@@ -531,7 +531,7 @@ Partial Public Class frm_pkc_main
 
         If iRB_PFAnz = 2 Then Exit Sub
         iRB_PFAnz = 2
-        PictureBox_PF1x.Image = New System.Drawing.Bitmap(Application.StartupPath & "\gfx\pf2x.bmp")
+        PictureBox_PF1x.Image = New System.Drawing.Bitmap(Application.StartupPath & "/gfx/pf2x.bmp")
 
         Call Berechnung()
 
@@ -552,7 +552,7 @@ Partial Public Class frm_pkc_main
 
         If iRB_PFForm = 1 Then Exit Sub
         iRB_PFForm = 1
-        PictureBox_PFA.Image = New System.Drawing.Bitmap(Application.StartupPath & "\gfx\pf_a.bmp")
+        PictureBox_PFA.Image = New System.Drawing.Bitmap(Application.StartupPath & "/gfx/pf_a.bmp")
 
         ' The shown key geometry is updated before the calculation runs.
         Call PF_GeoShow()
@@ -564,7 +564,7 @@ Partial Public Class frm_pkc_main
 
         If iRB_PFForm = 2 Then Exit Sub
         iRB_PFForm = 2
-        PictureBox_PFA.Image = New System.Drawing.Bitmap(Application.StartupPath & "\gfx\pf_b.bmp")
+        PictureBox_PFA.Image = New System.Drawing.Bitmap(Application.StartupPath & "/gfx/pf_b.bmp")
 
         Call PF_GeoShow()
 
@@ -584,7 +584,7 @@ Partial Public Class frm_pkc_main
 
         If iRB_PFDINBl = 1 Then Exit Sub
         iRB_PFDINBl = 1
-        PictureBox_PFB1.Image = New System.Drawing.Bitmap(Application.StartupPath & "\gfx\pfb1.bmp")
+        PictureBox_PFB1.Image = New System.Drawing.Bitmap(Application.StartupPath & "/gfx/pfb1.bmp")
 
         ' The standard length list is refilled for the new series before recalculating.
         Call Fill_ComboBox_Geo_PFL()
@@ -596,7 +596,7 @@ Partial Public Class frm_pkc_main
 
         If iRB_PFDINBl = 2 Then Exit Sub
         iRB_PFDINBl = 2
-        PictureBox_PFB1.Image = New System.Drawing.Bitmap(Application.StartupPath & "\gfx\pfb2.bmp")
+        PictureBox_PFB1.Image = New System.Drawing.Bitmap(Application.StartupPath & "/gfx/pfb2.bmp")
 
         Call Fill_ComboBox_Geo_PFL()
 
@@ -607,7 +607,7 @@ Partial Public Class frm_pkc_main
 
         If iRB_PFDINBl = 3 Then Exit Sub
         iRB_PFDINBl = 3
-        PictureBox_PFB1.Image = New System.Drawing.Bitmap(Application.StartupPath & "\gfx\pfb3.bmp")
+        PictureBox_PFB1.Image = New System.Drawing.Bitmap(Application.StartupPath & "/gfx/pfb3.bmp")
 
         Call Fill_ComboBox_Geo_PFL()
 
@@ -632,7 +632,7 @@ Partial Public Class frm_pkc_main
 
         If iRB_PFL = 1 Then Exit Sub
         iRB_PFL = 1
-        PictureBox_PFL_DIN.Image = New System.Drawing.Bitmap(Application.StartupPath & "\gfx\pfl_din.bmp")
+        PictureBox_PFL_DIN.Image = New System.Drawing.Bitmap(Application.StartupPath & "/gfx/pfl_din.bmp")
         ComboBox_Geo_PFL.Visible = True
         Label_Geo_PFL.Visible = True
 
@@ -649,7 +649,7 @@ Partial Public Class frm_pkc_main
 
         If iRB_PFL = 2 Then Exit Sub
         iRB_PFL = 2
-        PictureBox_PFL_DIN.Image = New System.Drawing.Bitmap(Application.StartupPath & "\gfx\pfl_x.bmp")
+        PictureBox_PFL_DIN.Image = New System.Drawing.Bitmap(Application.StartupPath & "/gfx/pfl_x.bmp")
 
         ComboBox_Geo_PFL.Visible = False
         Label_Geo_PFL.Visible = False

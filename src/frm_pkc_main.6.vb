@@ -355,7 +355,7 @@ Partial Public Class frm_pkc_main
 
         ' The background sketch is loaded from the gfx folder under the startup path. A missing
         ' file throws here.
-        bmp = New System.Drawing.Bitmap(Application.StartupPath + "\gfx\pkc01.bmp")
+        bmp = New System.Drawing.Bitmap(Application.StartupPath + "/gfx/pkc01.bmp")
         gMain.DrawImage(bmp, 0, 0)
 
 
@@ -466,7 +466,7 @@ Partial Public Class frm_pkc_main
 
         gMain.Clear(Color.WhiteSmoke)
 
-        bmp = New System.Drawing.Bitmap(Application.StartupPath + "\gfx\pkc_forces.bmp")
+        bmp = New System.Drawing.Bitmap(Application.StartupPath + "/gfx/pkc_forces.bmp")
         gMain.DrawImage(bmp, 0, 0)
 
         ' 1. Text

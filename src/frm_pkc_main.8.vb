@@ -26,7 +26,7 @@ Partial Public Class frm_pkc_main
         Dim pen As New Pen(Color.FromArgb(240, 241, 245), 5.0F)
         ' The file under gfx must exist next to the executable; the Bitmap constructor throws if
         ' it cannot load it.
-        Dim pic_pkc1 As New Bitmap(Application.StartupPath & "\gfx\report_logo.bmp")
+        Dim pic_pkc1 As New Bitmap(Application.StartupPath & "/gfx/report_logo.bmp")
 
         e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         e.Graphics.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias

@@ -254,6 +254,8 @@ Partial Public Class frm_pkc_main
         Dim wClient As New System.Net.WebClient
         Dim answer As String = ""
 
+        WebBrowser1.Navigate("https://www.calcsoft.example/version/pkc.php?v=" & sVC_Content)
+
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
