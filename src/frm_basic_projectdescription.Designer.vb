@@ -210,7 +210,6 @@ Partial Class frm_basic_projectdescription
         '
         'Panel_Buttonbar
         '
-        Me.Panel_Buttonbar.BackColor = System.Drawing.Color.Black
         Me.Panel_Buttonbar.Controls.Add(Me.btn_Exit)
         Me.Panel_Buttonbar.Controls.Add(Me.btn_Apply)
         Me.Panel_Buttonbar.Location = New System.Drawing.Point(0, 280)

@@ -88,7 +88,6 @@ Partial Class frm_pkc_info
         '
         'Panel_Buttonbar
         '
-        Me.Panel_Buttonbar.BackColor = System.Drawing.Color.Black
         Me.Panel_Buttonbar.Controls.Add(Me.btn_OK)
         Me.Panel_Buttonbar.Location = New System.Drawing.Point(0, 140)
         Me.Panel_Buttonbar.Name = "Panel_Buttonbar"

@@ -412,7 +412,6 @@ Partial Class frm_pkc_orderform
         '
         'Panel_Buttonbar
         '
-        Me.Panel_Buttonbar.BackColor = System.Drawing.Color.Black
         Me.Panel_Buttonbar.Controls.Add(Me.btn_OrderDoc)
         Me.Panel_Buttonbar.Controls.Add(Me.btn_Exit)
         Me.Panel_Buttonbar.Controls.Add(Me.btn_OK)

@@ -135,7 +135,6 @@ Partial Class frm_pkc_register
         '
         'Panel_Buttonbar
         '
-        Me.Panel_Buttonbar.BackColor = System.Drawing.Color.Black
         Me.Panel_Buttonbar.Controls.Add(Me.btn_Exit)
         Me.Panel_Buttonbar.Controls.Add(Me.btn_Activate)
         Me.Panel_Buttonbar.Location = New System.Drawing.Point(0, 140)
