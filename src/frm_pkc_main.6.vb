@@ -300,18 +300,18 @@ Partial Public Class frm_pkc_main
             ' Below 1 is red, 1 up to under 1.1 is gold, and 1.1 or more stays plain.
             If dPKC_SW < 1 Then
                 .Item(1, 2).Selected = True
-                .CurrentCell.Style = withTypeE2
+                .Item(1, 2).Style = withTypeE2
             ElseIf dPKC_SW < 1.1 Then
                 .Item(1, 2).Selected = True
-                .CurrentCell.Style = withTypeW1
+                .Item(1, 2).Style = withTypeW1
             End If
 
             If dPKC_SN < 1 Then
                 .Item(3, 2).Selected = True
-                .CurrentCell.Style = withTypeE2
+                .Item(3, 2).Style = withTypeE2
             ElseIf dPKC_SN < 1.1 Then
                 .Item(3, 2).Selected = True
-                .CurrentCell.Style = withTypeW1
+                .Item(3, 2).Style = withTypeW1
             End If
 
         End With

@@ -37,7 +37,7 @@ Partial Public Class frm_pkc_main
         iSeite = 1
         iSeitenAnz = 1
 
-        Using g As Graphics = e.Graphics
+        Dim g As Graphics = e.Graphics
         With g
             .DrawRectangle(Pens.Black, Rect_Border)
 
@@ -455,7 +455,6 @@ Partial Public Class frm_pkc_main
             End If
 
         End With
-        End Using
     End Sub
 
 #End Region

@@ -90,19 +90,18 @@ Partial Public Class frm_pkc_main
     Public Sub PKC_Load(sPKCFName As String)
         ' Laden der Daten + Anzeigen
         '-------------------------------------------------------
-        bStartLoadFinished = False
 
         ' wenn das PfannenDB ungültig geladen wird ist in RecordField(0.1) was drin, das geht sonst net!
         sDB_Field(0, 1) = ""
         DB_Load(sPKCFName, vbTab)
 
         ' Only version "V3" files are accepted. On any other version the method exits before any
-        ' field is copied, so the current inputs stay as they are and bStartLoadFinished stays
-        ' False.
+        ' field is copied, so the current inputs stay as they are.
         If sDB_Field(0, 1) <> "V3" Then
             MsgBox(sLX_MSG(114, 2) & vbNewLine & sLX_MSG(114, 3), MsgBoxStyle.Exclamation, sLX_MSG(114, 1))
             Exit Sub
         End If
+        bStartLoadFinished = False
 
         ' File layout: row 0 is the header and version, rows 1-6 are the project description, rows
         ' 7-34 are inputs 1-28, and row 35 is the L2 auto flag. PKC_Save must write the same rows.

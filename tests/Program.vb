@@ -14,6 +14,8 @@ Public Module Program
         If Not bKeepSettings Then
             sAppDataFolder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName()) & "\LORMELIN"
         End If
+        ' A new process starts unloaded; the designer's radio buttons recalculate otherwise.
+        bStartLoadFinished = False
         WithDialogs(Sub() Main.Show())
         Return Main
     End Function

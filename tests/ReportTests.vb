@@ -1,0 +1,47 @@
+Public Class ReportTests
+
+    <Fact>
+    Public Sub CopyPutsInputsDescriptionAndResultsOnTheClipboard()
+        Dim f = StartMain()
+        TypeIn(f.TextBox_Input1, "312.5")
+        Calc()
+        Clipboard.Clear()
+        Assert.Equal({sLX_MSG(53, 1)}, WithDialogs(Sub() f.ms_File_Copy.PerformClick()))
+        Dim lines = Clipboard.GetText().Split({vbNewLine}, StringSplitOptions.None)
+        Assert.Contains(sLX_PDescr(2) & vbTab & "Example project", lines)
+        Assert.Contains(sLX_PDescr(4) & vbTab & "-", lines)
+        Assert.Contains(sLX_InputLabel(1) & vbTab & "312,5" & vbTab & "Nm", lines)
+        Assert.Contains(sLX_InputLabel(4), lines)
+        Assert.Contains(sLX_PrintProject(8) & vbTab & f.ToolStripStatusLabel_PF.Text, lines)
+        For i = 0 To 9
+            Dim r = f.DataGridView1.Rows(i)
+            Assert.Contains(String.Join(vbTab, r.Cells(0).Value & ":", r.Cells(1).Value, r.Cells(2).Value, r.Cells(3).Value, r.Cells(4).Value), lines)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub PrintPrintPreviewAndPageDrawTheReportOnOnePage()
+        Dim f = StartMain()
+        Dim pages As New List(Of Boolean)
+        AddHandler f.PrintDocument1.PrintPage, Sub(s, e) pages.Add(e.HasMorePages)
+        ' Print from the menu, confirmed in the print dialog, goes to the default printer (PDF).
+        Assert.Single(WithDialogs(Sub() f.ms_File_Print.PerformClick(), Sub(frm) frm.AcceptButton.PerformClick()))
+        Assert.Equal({False}, pages)
+        ' The preview renders the page too.
+        Assert.Single(WithDialogs(Sub() f.ms_File_PrintPreview.PerformClick()))
+        Assert.Equal({False, False}, pages)
+        ' The page itself, drawn to a bitmap: text and lines, not blank.
+        Dim preview As New Printing.PreviewPrintController
+        f.PrintDocument1.PrintController = preview
+        f.PrintDocument1.Print()
+        Dim page = New Bitmap(preview.GetPreviewPageInfo().Single().Image)
+        Dim dark = 0
+        For x = 0 To page.Width - 1 Step 4
+            For y = 0 To page.Height - 1 Step 4
+                If page.GetPixel(x, y).GetBrightness() < 0.5 Then dark += 1
+            Next
+        Next
+        Assert.InRange(dark, 200, page.Width * page.Height \ 64)
+    End Sub
+
+End Class
