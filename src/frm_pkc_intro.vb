@@ -57,7 +57,9 @@ Public Class frm_pkc_intro
 
         ' - Close automatically
         Timer1.Interval = 3500
-        ' The form closes after 3500 ms unless a click closes it first.
+        ' The form closes after 3500 ms unless a click closes it first. The timer of an earlier
+        ' showing may still run, so it is stopped first and each showing counts from its start.
+        Timer1.Stop()
         Timer1.Start()
 
     End Sub

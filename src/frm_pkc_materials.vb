@@ -177,6 +177,9 @@ Public Class frm_pkc_materials
         'DataGridView_Mat - Datagrid leeren, Spalten erstellen und füllen
 
         With DataGridView_Mat
+            ' Mono's grid fails to drop the columns while a current cell is set (second opening,
+            ' search, favourites), so the current cell is cleared first.
+            .CurrentCell = Nothing
             .RowCount = 1
             ' Setting the column count to zero drops all columns and with them all rows, so the
             ' grid is rebuilt from scratch on each call.
@@ -354,13 +357,15 @@ Skip_Next_Row:
         Dim i As Integer
 
         SelectedIndex = -1
-        For i = Nothing To DataGridView_Mat.RowCount
+        For i = Nothing To DataGridView_Mat.RowCount - 1
             If DataGridView_Mat.Rows(i).Selected = True Then
                 SelectedRow = i
                 SelectedIndex = SelectedRow
                 Exit For
             End If
         Next i
+        ' No row selected (the grid clears its selection when shown under Mono): keep the material.
+        If SelectedIndex = -1 Then Exit Sub
 
         ' The hidden Index column holds sMat(j, 0), so iDBIndex stays a database position even
         ' when favourites or a search hide rows.
@@ -610,8 +615,9 @@ Skip_Next_Row:
     End Sub
 
     ''' <summary>
-    ''' The three text fields are stored as typed. Yield strength and safety factor go through Val,
-    ''' so text Val cannot read becomes 0. Column widths are not saved on this path.
+    ''' The three text fields and the yield strength are stored as typed, for UserMat_Show to show
+    ''' again. Yield strength and safety factor go through Val, so text Val cannot read becomes 0.
+    ''' Column widths are not saved on this path.
     ''' </summary>
     Private Sub Mat_AcceptUser()
         Select Case iMat_Destination
@@ -619,6 +625,7 @@ Skip_Next_Row:
                 sUserMat_Welle(1) = txt_UserMat1.Text
                 sUserMat_Welle(2) = txt_UserMat2.Text
                 sUserMat_Welle(3) = txt_UserMat3.Text
+                sUserMat_Welle(4) = txt_UserMat4.Text
                 dMat_Re_Rm_Welle = Val(txt_UserMat4.Text)
                 dMat_S_Welle = Val(txt_UserMatS.Text)
                 ' Index 0 marks a material with no database record.
@@ -627,6 +634,7 @@ Skip_Next_Row:
                 sUserMat_Nabe(1) = txt_UserMat1.Text
                 sUserMat_Nabe(2) = txt_UserMat2.Text
                 sUserMat_Nabe(3) = txt_UserMat3.Text
+                sUserMat_Nabe(4) = txt_UserMat4.Text
                 dMat_Re_Rm_Nabe = Val(txt_UserMat4.Text)
                 dMat_S_Nabe = Val(txt_UserMatS.Text)
                 iMat_Index_Nabe = Nothing 'Keine Datenbankverknüpfung - Benutzerdefinierter Werkstoff
@@ -635,6 +643,7 @@ Skip_Next_Row:
                 sUserMat_PF(1) = txt_UserMat1.Text
                 sUserMat_PF(2) = txt_UserMat2.Text
                 sUserMat_PF(3) = txt_UserMat3.Text
+                sUserMat_PF(4) = txt_UserMat4.Text
                 dMat_Re_Rm_PF = Val(txt_UserMat4.Text)
                 dMat_S_PF = Val(txt_UserMatS.Text)
                 iMat_Index_PF = Nothing 'Keine Datenbankverknüpfung - Benutzerdefinierter Werkstoff
@@ -712,10 +721,15 @@ Skip_Next_Row:
         Fill_DG_Mat()
 
 
-        ' Rebuilding clears the selection, so a row is selected again. With bFillMode off this
+        ' Rebuilding clears the selection, so the row of the same material is selected again if
+        ' it is still listed (with only favourites shown it may not be). With bFillMode off this
         ' fires SelectionChanged and refreshes the labels. MatFav_Save then stores the flags.
-        DataGridView_Mat.FirstDisplayedScrollingRowIndex = iDBIndex - 1
-        DataGridView_Mat.Rows(iDBIndex - 1).Selected = True
+        For Each r As DataGridViewRow In DataGridView_Mat.Rows
+            If Val(r.Cells(0).Value) = iDBIndex Then
+                DataGridView_Mat.FirstDisplayedScrollingRowIndex = r.Index
+                r.Selected = True
+            End If
+        Next
 
         MatFav_Save()
 
@@ -1076,6 +1090,8 @@ Skip_Next_Row:
     ''' is selected.
     ''' </summary>
     Private Sub MatShowDB()
+        ' The accept menu and toolbar button follow the panel shown.
+        bUserMat = False
         '-Menüleiste, Domänenbereich --------------------------------------------------------------------------------------------------------------------------
         ms_View_Favs.Enabled = True 'nur Favoriten anzeigen (Datenbank)
         ms_Edit.Enabled = True 'Favoritenzeichen ändern (Datenbank)
@@ -1173,6 +1189,7 @@ Skip_Next_Row:
     ''' panel is shown.
     ''' </summary>
     Private Sub MatShowUser()
+        bUserMat = True
         '-Menüleiste, Domänenbereich --------------------------------------------------------------------------------------------------------------------------
         ms_View_Favs.Enabled = False 'nur Favoriten anzeigen (Datenbank)
         ms_Edit.Enabled = False 'Favoritenzeichen ändern (Datenbank)
