@@ -135,6 +135,8 @@ Partial Public Class frm_pkc_main
             ' Printing starts only when the user confirms; Cancel prints nothing.
             If .ShowDialog = DialogResult.OK Then
                 .Document = PrintDocument1
+                ' Mono's print preview leaves its own controller on the document: print to the printer.
+                PrintDocument1.PrintController = New Printing.StandardPrintController
                 PrintDocument1.Print()
             End If
         End With

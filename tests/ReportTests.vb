@@ -24,12 +24,14 @@ Public Class ReportTests
         Dim f = StartMain()
         Dim pages As New List(Of Boolean)
         AddHandler f.PrintDocument1.PrintPage, Sub(s, e) pages.Add(e.HasMorePages)
-        ' Print from the menu, confirmed in the print dialog, goes to the default printer (PDF).
-        Assert.Single(WithDialogs(Sub() f.ms_File_Print.PerformClick(), Sub(frm) frm.AcceptButton.PerformClick()))
-        Assert.Equal({False}, pages)
-        ' The preview renders the page too.
+        ' The preview renders the page.
         Assert.Single(WithDialogs(Sub() f.ms_File_PrintPreview.PerformClick()))
+        Assert.Equal({False}, pages)
+        ' Print from the menu afterwards, confirmed in the print dialog: one job on the default printer.
+        Dim jobs = PrinterJobs()
+        Assert.Single(WithDialogs(Sub() f.ms_File_Print.PerformClick(), Sub(frm) frm.AcceptButton.PerformClick()))
         Assert.Equal({False, False}, pages)
+        Assert.Equal(jobs + 1, PrinterJobs())
         ' The page itself, drawn to a bitmap: text and lines, not blank.
         Dim preview As New Printing.PreviewPrintController
         f.PrintDocument1.PrintController = preview
@@ -43,5 +45,13 @@ Public Class ReportTests
         Next
         Assert.InRange(dark, 200, page.Width * page.Height \ 64)
     End Sub
+
+    ' The jobs, pending or done, that CUPS lists.
+    Private Function PrinterJobs() As Integer
+        Dim p = Process.Start(New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim n = p.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+        p.WaitForExit()
+        Return n
+    End Function
 
 End Class
