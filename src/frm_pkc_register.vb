@@ -30,6 +30,9 @@ Public Class frm_pkc_register
         sKdNr = Me.txt_CustomerNr.Text
         sLicenseKey = Me.txt_LicenseKey.Text
 
+        ' SW_Register saves the order data with this name and number: load the rest of it first.
+        Call Order_Load()
+
         ' SW_Register stores the entries; with a key shorter than 15 characters it stops with an
         ' exception after pkcreg.ini is written. The check below decides either way.
         Try

@@ -75,7 +75,7 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub OrderDataIsKeptInOrderIniAndShownAgain()
+    Public Sub OrderDataIsKeptInOrderIniAndShownAgainAlsoAfterARefusedActivation()
         Dim f = StartMain()
         WithDialogs(Sub() f.ts_OrderForm.PerformClick(),
                     Answer(Of frm_pkc_orderform)(
@@ -88,15 +88,24 @@ Public Class DialogTests
         Dim sIni = sAppDataFolder & "\order.ini"
         Assert.Equal("Acme Gears", IniValue(sIni, "company:"))
         Assert.Equal("doe@acme.example", IniValue(sIni, "email:"))
+        ' After a restart, which begins with no order data loaded, a refused activation adds its
+        ' name and number to the order data and keeps the rest.
+        f = StartMain(True)
+        sOA_Company = Nothing : sOA_Name = Nothing : sOA_Email = Nothing
+        Dim seen As New List(Of String)
+        WithDialogs(Sub() f.ms_Help_Activate.PerformClick(), Register("Test User", "12345", "ABCDEFGHIJKLMNOP", seen))
+        Assert.Contains(sLX_MSG(116, 1), seen)
+        Assert.Equal("Acme Gears", IniValue(sIni, "company:"))
+        Assert.Equal("12345", IniValue(sIni, "c-no:"))
         Dim shown As String = Nothing
         WithDialogs(Sub() f.ms_Help_OrderForm.PerformClick(),
                     Answer(Of frm_pkc_orderform)(
                         Sub(o)
-                            shown = String.Join("|", o.txt_Company.Text, o.txt_Name.Text, o.lbl_Price.Text, o.lbl_UPrice.Text, o.lbl_NN.Text, o.lbl_Post.Text)
+                            shown = String.Join("|", o.txt_Company.Text, o.txt_Name.Text, o.txt_Email.Text, o.txt_Register.Text, o.lbl_Price.Text, o.lbl_UPrice.Text, o.lbl_NN.Text, o.lbl_Post.Text)
                             o.txt_Company.Text = "Cancelled Ltd"
                             o.btn_Exit.PerformClick()
                         End Sub))
-        Assert.Equal(String.Join("|", "Acme Gears", "Doe", sVC_Price, sVC_UPrice, sVC_NN, sVC_Post), shown)
+        Assert.Equal(String.Join("|", "Acme Gears", "Doe", "doe@acme.example", "Test User", sVC_Price, sVC_UPrice, sVC_NN, sVC_Post), shown)
         Assert.Equal("49.00", sVC_Price)
         Assert.Equal("Acme Gears", IniValue(sIni, "company:"))
     End Sub
