@@ -1,6 +1,11 @@
 ' File helpers: text files of separated fields in sDB_Field, and the settings folder copy.
 Module mdl_basic_db
 
+    ' Line breaks inside a field (the multi-line remark) are written as the symbols for CR and LF,
+    ' so each row stays one line of the file.
+    Private ReadOnly sCR As String = ChrW(&H240D)
+    Private ReadOnly sLF As String = ChrW(&H240A)
+
     Public Sub DB_Load(ByVal sFName As String, ByVal sSeparator As String)
 
         If IO.File.Exists(sFName) = False Then Exit Sub
@@ -15,7 +20,7 @@ Module mdl_basic_db
         iDB_Field_SpaltenCount = 0
 
         For i = 0 To iDB_Field_ZeilenCount
-            Dim sFields() As String = Split(sLines(i), sSeparator)
+            Dim sFields() As String = Split(sLines(i).Replace(sCR, vbCr).Replace(sLF, vbLf), sSeparator)
             For k = 0 To sFields.Length - 1
                 sDB_Field(i, k) = sFields(k)
             Next
@@ -33,7 +38,7 @@ Module mdl_basic_db
             For k = 0 To iLastColumn
                 sFields(k) = sDB_Field(i, k)
             Next
-            sLines(i) = Join(sFields, sSeparator)
+            sLines(i) = Join(sFields, sSeparator).Replace(vbCr, sCR).Replace(vbLf, sLF)
         Next
 
         IO.File.WriteAllLines(sFName, sLines, New Text.UTF8Encoding(False))

@@ -15,7 +15,7 @@ Public Class FileTests
     End Function
 
     <Fact>
-    Public Sub SavedProjectOpensWithTheSameInputsAndResults()
+    Public Sub SavedProjectOpensWithTheSameInputsResultsAndTwoLineRemark()
         Dim f = StartMain()
         Dim sFile = NewFile("gearbox")
         TypeIn(f.TextBox_Input1, "180")
@@ -28,15 +28,16 @@ Public Class FileTests
         f.CheckBox_L2_free.Checked = False
         TypeIn(f.TextBox_Input5, "70")
         sPDescr(0) = "Gearbox"
+        sPDescr(5) = "Hub shrunk on" & vbNewLine & "keyway milled"
         ' Save from the menu with the file name already set.
         sPKC_FileNameFull = sFile
         Assert.Empty(WithDialogs(Sub() f.ms_SaveFile.PerformClick()))
         Dim saved = Shown(f)
         f = StartMain()
         Assert.NotEqual(saved, Shown(f))
-        f.PKC_Load(sFile)
+        Assert.Empty(WithDialogs(Sub() f.PKC_Load(sFile)))
         Assert.Equal(saved, Shown(f))
-        Assert.Equal("Gearbox", sPDescr(0))
+        Assert.Equal({"Gearbox", "Hub shrunk on" & vbNewLine & "keyway milled"}, {sPDescr(0), sPDescr(5)})
         Assert.EndsWith(IO.Path.GetFileName(sFile), f.Text)
     End Sub
 
