@@ -721,9 +721,11 @@ Skip_Next_Row:
         Fill_DG_Mat()
 
 
-        ' Rebuilding clears the selection, so the row of the same material is selected again if
-        ' it is still listed (with only favourites shown it may not be). With bFillMode off this
-        ' fires SelectionChanged and refreshes the labels. MatFav_Save then stores the flags.
+        ' The rebuilt grid selects its first row (under Mono), so the selection is cleared and the
+        ' row of the same material is selected again if it is still listed (with only favourites
+        ' shown it may not be). With bFillMode off this fires SelectionChanged and refreshes the
+        ' labels. MatFav_Save then stores the flags.
+        DataGridView_Mat.ClearSelection()
         For Each r As DataGridViewRow In DataGridView_Mat.Rows
             If Val(r.Cells(0).Value) = iDBIndex Then
                 DataGridView_Mat.FirstDisplayedScrollingRowIndex = r.Index
@@ -833,6 +835,7 @@ Skip_Next_Row:
         ' message 81.
         If Val(TextBox_WS.Text) < 1 Then
             TextBox_WS.Text = "1"
+            TextBox_WS_KeyUp(TextBox_WS, Nothing) ' pzul for the corrected value
             TextBox_WS.SelectAll()
             TextBox_WS.Focus()
             MsgBox(sLX_MSG(81, 2), MsgBoxStyle.Critical, sLX_MSG(81, 1)) 'Eingabe nicht plausibel
@@ -868,6 +871,7 @@ Skip_Next_Row:
                 txt_UserMat4.Focus()
                 MsgBox(sLX_MSG(82, 2), MsgBoxStyle.Critical, sLX_MSG(82, 1)) 'Eingabe für Division nicht möglich
         End Select
+        txt_UserMatS_KeyUp(txt_UserMatS, Nothing) ' pzul for the corrected value
     End Sub
 
     Private Sub Language_Set()

@@ -89,6 +89,57 @@ Public Class MaterialTests
         Assert.Equal({"1" & vbTab & "1", "5" & vbTab & "0", "8" & vbTab & "1", "9" & vbTab & "1"}, {sFav(0), sFav(4), sFav(7), sFav(8)})
     End Sub
 
+    ' Types the value into the field (each key release recomputes the pressure) and goes on to
+    ' the next control; returns the captions of the messages.
+    Private Shared Function TypeAndLeave(box As TextBox, value As String, nextControl As Control) As List(Of String)
+        Return WithDialogs(Sub()
+                               box.Focus()
+                               box.Text = value
+                               GetType(frm_pkc_materials).GetMethod(box.Name & "_KeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box.FindForm(), {box, New KeyEventArgs(Keys.D0)})
+                               nextControl.Focus()
+                           End Sub)
+    End Function
+
+    <Fact>
+    Public Sub CorrectedSafetyFactorOrStrengthShowsThePressureThatIsAccepted()
+        Dim f = StartMain()
+        Dim shown As New List(Of String)
+        WithDialogs(Sub() f.btn_MatWelle.PerformClick(), Answer(Of frm_pkc_materials)(
+            Sub(m)
+                PickRow(m, 0)
+                shown.AddRange(TypeAndLeave(m.TextBox_WS, "0.5", m.btn_Accept))
+                shown.Add(m.TextBox_WS.Text & "|" & m.Label_Mat_pzul.Text)
+                m.btn_Accept.PerformClick()
+            End Sub))
+        Assert.Equal("215", f.Label_MatWelle_pzul.Text)
+        WithDialogs(Sub() f.btn_MatWelle.PerformClick(), Answer(Of frm_pkc_materials)(
+            Sub(m)
+                m.ms_MatShowUser.PerformClick()
+                shown.AddRange(TypeAndLeave(m.txt_UserMat4, "300", m.txt_UserMatS))
+                shown.AddRange(TypeAndLeave(m.txt_UserMatS, "0.5", m.txt_UserMat4))
+                shown.Add(m.txt_UserMatS.Text & "|" & m.Label_Mat_pzul_User.Text)
+                shown.AddRange(TypeAndLeave(m.txt_UserMat4, "0", m.txt_UserMatS))
+                shown.Add(m.txt_UserMat4.Text & "|" & m.Label_Mat_pzul_User.Text)
+                m.btn_ExitUser.PerformClick()
+            End Sub))
+        Assert.Equal({sLX_MSG(81, 1), "1|215", sLX_MSG(81, 1), "1|300", sLX_MSG(82, 1), "1|1"}, shown)
+    End Sub
+
+    <Fact>
+    Public Sub FavouriteToggleKeepsTheChosenMaterial()
+        Dim f = StartMain()
+        Dim shown As String = Nothing
+        WithDialogs(Sub() f.btn_MatWelle.PerformClick(), Answer(Of frm_pkc_materials)(
+            Sub(m)
+                PickRow(m, 8)
+                m.ms_Edit_Fav.PerformClick()
+                shown = m.Label_WBez.Text
+                m.btn_Accept.PerformClick()
+            End Sub))
+        Assert.Equal("42CrMo4", shown)
+        Assert.Equal("42CrMo4", f.Label_MatWelle1.Text)
+    End Sub
+
     <Fact>
     Public Sub InfoCenterShowsOperatingFactorAndMaterialTables()
         Dim f = StartMain()

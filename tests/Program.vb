@@ -24,10 +24,11 @@ Public Module Program
     ' after handing it to the handler; returns the captions of the windows it closed.
     Public Function WithDialogs(action As Action, Optional handler As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
+        Dim shownBefore = Application.OpenForms.Cast(Of Form).Where(Function(frm) frm.Visible).ToList()
         Dim t As New Timer With {.Interval = 150}
         AddHandler t.Tick, Sub()
                                For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If frm.Modal AndAlso frm.Visible Then
+                                   If frm.Modal AndAlso frm.Visible AndAlso Not shownBefore.Contains(frm) Then
                                        seen.Add(frm.Text)
                                        If handler IsNot Nothing Then handler(frm)
                                        If Not frm.IsDisposed AndAlso frm.Visible Then frm.Close()
