@@ -11,6 +11,9 @@ Public Class StatusTests
         Assert.Equal(7, iDec)
         Assert.False(f.ts_DecPlus.Enabled)
         Assert.Equal(label & sLX_Main_Header_Label_Buttons(12), f.ToolStripStatusLabel_DS.Text)
+        ' and the status bar field is wide enough for it
+        Dim ds = f.ToolStripStatusLabel_DS
+        Assert.InRange(TextRenderer.MeasureText(ds.Text, ds.Font, Size.Empty, TextFormatFlags.NoPadding).Width, 1, ds.Width - ds.Padding.Horizontal)
         Assert.Equal(dPKC_PvorhW.ToString, GridRow(0)(0))
         For i = 1 To 8
             Click(f.ts_DecMinus)
