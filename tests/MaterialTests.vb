@@ -89,17 +89,6 @@ Public Class MaterialTests
         Assert.Equal({"1" & vbTab & "1", "5" & vbTab & "0", "8" & vbTab & "1", "9" & vbTab & "1"}, {sFav(0), sFav(4), sFav(7), sFav(8)})
     End Sub
 
-    ' Types the value into the field (each key release recomputes the pressure) and goes on to
-    ' the next control; returns the captions of the messages.
-    Private Shared Function TypeAndLeave(box As TextBox, value As String, nextControl As Control) As List(Of String)
-        Return WithDialogs(Sub()
-                               box.Focus()
-                               box.Text = value
-                               GetType(frm_pkc_materials).GetMethod(box.Name & "_KeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box.FindForm(), {box, New KeyEventArgs(Keys.D0)})
-                               nextControl.Focus()
-                           End Sub)
-    End Function
-
     <Fact>
     Public Sub CorrectedSafetyFactorOrStrengthShowsThePressureThatIsAccepted()
         Dim f = StartMain()

@@ -4,14 +4,22 @@ Public Module Steps
     ' Goes into the field, types the value, releases the key, goes on to the Calculate button; no
     ' message may come up.
     Public Sub TypeIn(box As TextBox, value As String)
-        Assert.Empty(WithDialogs(Sub()
-                                     Assert.True(box.Focus())
-                                     box.Text = value
-                                     Dim m = GetType(frm_pkc_main).GetMethod(box.Name & "_KeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                     If m IsNot Nothing Then m.Invoke(Main, {box, New KeyEventArgs(Keys.D0)})
-                                     Main.btn_Calc.Focus()
-                                 End Sub))
+        Assert.Empty(TypeAndLeave(box, value, Main.btn_Calc))
     End Sub
+
+    ' Goes into the field, types the value, releases the key (the form's KeyUp handler of the
+    ' field, where it has one, runs) and goes on to the next control; returns the captions of the
+    ' messages that came up.
+    Public Function TypeAndLeave(box As TextBox, value As String, nextControl As Control) As List(Of String)
+        Return WithDialogs(Sub()
+                               Assert.True(box.Focus())
+                               box.Text = value
+                               Dim frm = box.FindForm()
+                               Dim m = frm.GetType().GetMethod(box.Name & "_KeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                               If m IsNot Nothing Then m.Invoke(frm, {box, New KeyEventArgs(Keys.D0)})
+                               nextControl.Focus()
+                           End Sub)
+    End Function
 
     ' Clicks Calculate; no message may come up.
     Public Sub Calc()
