@@ -44,7 +44,7 @@ Public Class frm_basic_infocenter
 
             .Columns.Add("Bsp", sInfo_cB(0, 3))
             .Columns("Bsp").Width = Val(sInfo_cB(1, 3))
-            .Columns("Art").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+            .Columns("Bsp").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
 
             ' Rows 0 and 1 of sInfo_cB hold the headings and widths, so the table rows start at
             ' index 2.

@@ -397,8 +397,8 @@ Partial Public Class frm_pkc_main
         Input_Check()
     End Sub
     Private Sub TextBox_Input5_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox_Input5.KeyUp
-        ' Val is used without replacing commas, because KeyPress only ever types periods.
-        dPKC_l2 = Val(TextBox_Input5.Text)
+        ' KeyPress only ever types periods, but a pasted value may hold a comma.
+        dPKC_l2 = Val(Replace(TextBox_Input5.Text, ",", "."))
     End Sub
 
 #Region "Material"
@@ -438,8 +438,8 @@ Partial Public Class frm_pkc_main
     Private Sub TextBox_Input6_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox_Input6.KeyUp
         ' Empty, "0" and "0." all parse to zero and are skipped, which avoids dividing by zero.
         ' The previous factor and result stay in place.
-        If Val(TextBox_Input6.Text) = 0 Then Exit Sub
-        dMat_S_Welle = Val(TextBox_Input6.Text)
+        If Val(Replace(TextBox_Input6.Text, ",", ".")) = 0 Then Exit Sub
+        dMat_S_Welle = Val(Replace(TextBox_Input6.Text, ",", "."))
         ' dMat_Re_Rm_Welle is divided by the factor, e.g. 355 / 2 = 177.5. Only the label is
         ' rounded to 2 places; the stored value is not.
         dPKC_Pzul_Welle = dMat_Re_Rm_Welle / dMat_S_Welle
@@ -500,8 +500,8 @@ Partial Public Class frm_pkc_main
     Private Sub TextBox_Input7_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox_Input7.KeyUp
         ' Zero or partial entries are skipped as for the shaft, so no division by zero occurs and
         ' the previous result stays.
-        If Val(TextBox_Input7.Text) = 0 Then Exit Sub
-        dMat_S_Nabe = Val(TextBox_Input7.Text)
+        If Val(Replace(TextBox_Input7.Text, ",", ".")) = 0 Then Exit Sub
+        dMat_S_Nabe = Val(Replace(TextBox_Input7.Text, ",", "."))
         ' For example, 300 / 2.5 = 120. Only the label is rounded.
         dPKC_Pzul_Nabe = dMat_Re_Rm_Nabe / dMat_S_Nabe
         Label_MatNabe_pzul.Text = Math.Round(dPKC_Pzul_Nabe, 2).ToString
@@ -561,8 +561,8 @@ Partial Public Class frm_pkc_main
     Private Sub TextBox_Input8_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox_Input8.KeyUp
         ' Zero or partial entries are skipped as for the shaft, so no division by zero occurs and
         ' the previous result stays.
-        If Val(TextBox_Input8.Text) = 0 Then Exit Sub
-        dMat_S_PF = Val(TextBox_Input8.Text)
+        If Val(Replace(TextBox_Input8.Text, ",", ".")) = 0 Then Exit Sub
+        dMat_S_PF = Val(Replace(TextBox_Input8.Text, ",", "."))
         ' For example, 600 / 3 = 200. Only the label is rounded.
         dPKC_Pzul_PF = dMat_Re_Rm_PF / dMat_S_PF
         Label_MatPF_pzul.Text = Math.Round(dPKC_Pzul_PF, 2).ToString

@@ -231,14 +231,15 @@ Partial Public Class frm_pkc_main
     Public Sub Check_dW()
 
         ' --------------------------------------------------------------------------------
-        dPKC_dW = Val(TextBox_Input2.Text)
+        dPKC_dW = Val(Replace(TextBox_Input2.Text, ",", "."))
 
         ' Bestimmung des Passfeldesatzes nach Wellendurchmesser
         ' wegen PF-Dimensionen: dPF_Dim(,)
+        iPF_DimIndex = 0
         Select Case iRB_PFDINBl
             Case 1  'DIN-Block I
                 ' When dW is at or below the lower diameter of the first row, the geometry is
-                ' zeroed and iPF_DimIndex keeps whatever value it had before.
+                ' zeroed and iPF_DimIndex stays 0, the unfilled row of zeros.
                 If dPKC_dW <= dPF_Dim1(1, 1) Then
                     Geo_Clear()  'Passfederdimensionen löschen, da Durchmesser dw kleiner als befugter Durchmesser
                     Exit Sub
@@ -266,11 +267,11 @@ Partial Public Class frm_pkc_main
         iPF_DimIndex = 1
         ' Picks the first row whose upper diameter (column 2) is at or above dW, so each range
         ' includes its upper bound. With upper bounds 10, 12 and 17, dW = 12 gives row 2 and dW =
-        ' 12.5 gives row 3. If dW is above every row, the index ends one past the last row;
-        ' Input_Check reports that case as error 3.
+        ' 12.5 gives row 3. If dW is above every row, the index ends at the last row, whose
+        ' diameter Input_Check writes back with error 3.
         Select Case iRB_PFDINBl
             Case 1  'DIN-Block I
-                Do While iPF_DimIndex <= iPF_Dim1_Anz
+                Do While iPF_DimIndex < iPF_Dim1_Anz
                     If dPKC_dW <= dPF_Dim1(iPF_DimIndex, 2) Then
                         Exit Do
                     End If
@@ -278,7 +279,7 @@ Partial Public Class frm_pkc_main
                 Loop
 
             Case 2 'DIN-Block II
-                Do While iPF_DimIndex <= iPF_Dim2_Anz
+                Do While iPF_DimIndex < iPF_Dim2_Anz
                     If dPKC_dW <= dPF_Dim2(iPF_DimIndex, 2) Then
                         Exit Do
                     End If
@@ -286,7 +287,7 @@ Partial Public Class frm_pkc_main
                 Loop
 
             Case 3 'DIN-Block III
-                Do While iPF_DimIndex <= iPF_Dim3_Anz
+                Do While iPF_DimIndex < iPF_Dim3_Anz
                     If dPKC_dW <= dPF_Dim3(iPF_DimIndex, 2) Then
                         Exit Do
                     End If
@@ -360,6 +361,8 @@ Partial Public Class frm_pkc_main
 
         ' Check der vorkommenden dW-Werte
         Check_dW()
+        ' Below the table Check_dW cleared the list, and it stays empty.
+        If iPF_DimIndex = 0 Then Exit Sub
 
         ' Check_dW has already run. With 0 it matched no block and left iPF_DimIndex at 1.
         If iRB_PFDINBl = 0 Then iRB_PFDINBl = 1
@@ -461,19 +464,19 @@ Partial Public Class frm_pkc_main
         ' Wert Mt kann nicht 0 sein
         dPKC_Mt = Val(Trim(Replace(TextBox_Input1.Text, ",", ".")))
 
-        ' Val stops at the first character it cannot read, so a comma here ends the number: "22,5"
-        ' gives 22. Only Mt and the label values swap the comma first.
-        dPKC_dW = Val(Trim(TextBox_Input2.Text))
+        ' Val stops at the first character it cannot read, so a comma would end the number ("22,5"
+        ' would give 22); like Mt and the label values, each field swaps the comma first.
+        dPKC_dW = Val(Trim(Replace(TextBox_Input2.Text, ",", ".")))
 
-        dPKC_cB = Val(Trim(TextBox_Input3.Text))
+        dPKC_cB = Val(Trim(Replace(TextBox_Input3.Text, ",", ".")))
 
-        dPKC_l2 = Val(Trim(TextBox_Input5.Text))
+        dPKC_l2 = Val(Trim(Replace(TextBox_Input5.Text, ",", ".")))
 
-        dMat_S_Welle = Val(Trim(TextBox_Input6.Text))
+        dMat_S_Welle = Val(Trim(Replace(TextBox_Input6.Text, ",", ".")))
 
-        dMat_S_Nabe = Val(Trim(TextBox_Input7.Text))
+        dMat_S_Nabe = Val(Trim(Replace(TextBox_Input7.Text, ",", ".")))
 
-        dMat_S_PF = Val(Trim(TextBox_Input8.Text))
+        dMat_S_PF = Val(Trim(Replace(TextBox_Input8.Text, ",", ".")))
 
         dPKC_b = Val(Trim(Replace(Label_Geo_PFB.Text, ",", ".")))
 
@@ -554,7 +557,7 @@ Partial Public Class frm_pkc_main
                 dPKC_PFL = Val(Trim(Replace(Label_Geo_PFL.Text, ",", ".")))
 
             Case 2
-                dPKC_PFL = Val(Trim(TextBox_Input4.Text))
+                dPKC_PFL = Val(Trim(Replace(TextBox_Input4.Text, ",", ".")))
 
                 ' Bereichsprüfung der Eingabe von PFL
                 Select Case iRB_PFForm                  ' RB Pform    1 => DIN A   ,  2 => DIN B

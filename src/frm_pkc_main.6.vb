@@ -347,6 +347,7 @@ Partial Public Class frm_pkc_main
         Dim iPosX As Integer
         Dim sZwText As String
         Dim iLenString As Integer
+        Dim fntText As New Font("Microsoft Sans Serif", 8.25), fntDim As New Font("Arial", 9), fntTol As New Font("Arial", 7)
 
         bmpMain = New System.Drawing.Bitmap(PictureBox_Dim.Width, PictureBox_Dim.Height, Imaging.PixelFormat.Format32bppArgb) 'buildup output bitmap
         gMain = Graphics.FromImage(bmpMain)
@@ -357,14 +358,15 @@ Partial Public Class frm_pkc_main
         ' file throws here.
         bmp = New System.Drawing.Bitmap(Application.StartupPath + "/gfx/pkc01.bmp")
         gMain.DrawImage(bmp, 0, 0)
+        bmp.Dispose()
 
 
         ' 1. Text
         sZwText = sLX_Results(2)
-        gMain.DrawString(sZwText, New Font("Microsoft Sans Serif", 8.25), Brushes.Black, 4, 5)
+        gMain.DrawString(sZwText, fntText, Brushes.Black, 4, 5)
 
         sZwText = sLX_Results(3)
-        gMain.DrawString(sZwText, New Font("Microsoft Sans Serif", 8.25), Brushes.Black, 4, 130)
+        gMain.DrawString(sZwText, fntText, Brushes.Black, 4, 130)
 
 
         ' ###################################
@@ -376,12 +378,12 @@ Partial Public Class frm_pkc_main
         ' Positionierung:
         iPosX = 103 - Int(iLenString / 2)
         iPosY = 102
-        gMain.DrawString(sZwText, New Font("Arial", 9), Brushes.Blue, iPosX, iPosY)
+        gMain.DrawString(sZwText, fntDim, Brushes.Blue, iPosX, iPosY)
 
         ' ###################################
         ' - oben links Welle Tolleranz Wellendurchmesser
         sZwText = Label_Geo_WL1_Tol.Text
-        gMain.DrawString(sZwText, New Font("Arial", 7), Brushes.Blue, iPosX + Int(iLenString) + 1, iPosY - 1)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, iPosX + Int(iLenString) + 1, iPosY - 1)
 
         ' ###################################
         ' - oben links Welle - Abstand Wellenmitte Nasenoberseite
@@ -390,12 +392,12 @@ Partial Public Class frm_pkc_main
         ' Positionierung:
         iPosX = 253
         iPosY = 102
-        gMain.DrawString(sZwText, New Font("Arial", 9), Brushes.Blue, iPosX, iPosY)
+        gMain.DrawString(sZwText, fntDim, Brushes.Blue, iPosX, iPosY)
 
         ' ###################################
         ' - oben links Welle Tolleranz Abstand Wellenmitte Nasenoberseite
         sZwText = Label_Geo_WT1_Tol.Text
-        gMain.DrawString(sZwText, New Font("Arial", 7), Brushes.Blue, iPosX + Int(iLenString) + 1, iPosY - 1)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, iPosX + Int(iLenString) + 1, iPosY - 1)
 
         ' ###################################
         ' - unten links Nabe Abstand Nabenmitte Nasenoberseite
@@ -404,12 +406,12 @@ Partial Public Class frm_pkc_main
         ' Positionierung:
         iPosX = 165
         iPosY = 226
-        gMain.DrawString(sZwText, New Font("Arial", 9), Brushes.Blue, iPosX, iPosY)
+        gMain.DrawString(sZwText, fntDim, Brushes.Blue, iPosX, iPosY)
 
         ' ###################################
         ' - unten links Nabe Tolleranz Nabendurchmesser
         sZwText = Label_Geo_NT2_Tol.Text
-        gMain.DrawString(sZwText, New Font("Arial", 7), Brushes.Blue, iPosX + Int(iLenString) + 1, iPosY - 1)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, iPosX + Int(iLenString) + 1, iPosY - 1)
 
         ' From here on, the origin is the bottom-right corner and everything is turned 180°.
         ' Combined with vertical text, the labels run bottom to top, and iPosX serves as the
@@ -424,14 +426,14 @@ Partial Public Class frm_pkc_main
         iLenString = Int(Len(sZwText) * 7)
         'Positionierung
         iPosX = 198
-        gMain.DrawString(sZwText, New Font("Arial", 9), Brushes.Blue, 26, iPosX, myFormat)
+        gMain.DrawString(sZwText, fntDim, Brushes.Blue, 26, iPosX, myFormat)
 
         ' ###################################
         ' - unten rechts Nabe  - PFB Index
         sZwText = "P9"
         ' The smaller index sits 3 pixels further in and starts 2 pixels past the estimated end of
         ' the dimension.
-        gMain.DrawString(sZwText, New Font("Arial", 7), Brushes.Blue, 29, iPosX + Int(iLenString) + 2, myFormat)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, 29, iPosX + Int(iLenString) + 2, myFormat)
 
 
         ' ######################
@@ -440,13 +442,17 @@ Partial Public Class frm_pkc_main
         iLenString = Int(Len(sZwText) * 7)
         'Positionierung
         iPosX = 83
-        gMain.DrawString(sZwText, New Font("Arial", 9), Brushes.Blue, 108, iPosX, myFormat)
+        gMain.DrawString(sZwText, fntDim, Brushes.Blue, 108, iPosX, myFormat)
 
         ' ###################################
         ' - unten rechts Nabe  - PFB Index
         sZwText = "P9"
-        gMain.DrawString(sZwText, New Font("Arial", 7), Brushes.Blue, 111, iPosX + Int(iLenString) + 2, myFormat)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, 111, iPosX + Int(iLenString) + 2, myFormat)
 
+        gMain.Dispose()
+        fntText.Dispose() : fntDim.Dispose() : fntTol.Dispose() : myFormat.Dispose()
+        ' The drawing before this one is released as it is replaced.
+        If PictureBox_Dim.Image IsNot Nothing Then PictureBox_Dim.Image.Dispose()
         PictureBox_Dim.Image = bmpMain
 
     End Sub
@@ -468,12 +474,17 @@ Partial Public Class frm_pkc_main
 
         bmp = New System.Drawing.Bitmap(Application.StartupPath + "/gfx/pkc_forces.bmp")
         gMain.DrawImage(bmp, 0, 0)
+        bmp.Dispose()
 
         ' 1. Text
         Dim sZwText As String
         sZwText = sLX_Results(15)
-        gMain.DrawString(sZwText, New Font("Microsoft Sans Serif", 8.25), Brushes.Black, 4, 5)
+        Dim fntText As New Font("Microsoft Sans Serif", 8.25)
+        gMain.DrawString(sZwText, fntText, Brushes.Black, 4, 5)
+        gMain.Dispose()
+        fntText.Dispose() : myFormat.Dispose()
 
+        If PictureBox_Forces.Image IsNot Nothing Then PictureBox_Forces.Image.Dispose()
         PictureBox_Forces.Image = bmpMain
 
     End Sub

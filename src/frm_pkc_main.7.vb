@@ -73,7 +73,7 @@ Partial Public Class frm_pkc_main
         sCombine = sCombine & sLX_PrintProject(8) & vbTab & Trim(ToolStripStatusLabel_PF.Text) & vbNewLine
         sCombine = sCombine & Label_Geo1.Text & vbTab & Label_Geo_PFB.Text & vbTab & "mm" & vbNewLine
         sCombine = sCombine & Label_Geo2.Text & vbTab & Label_Geo_PFH.Text & vbTab & "mm" & vbNewLine
-        sCombine = sCombine & Label_Geo4.Text & vbTab & Label_Geo_WL1.Text & vbTab & "mm" & vbNewLine
+        sCombine = sCombine & Label_Geo4.Text & vbTab & dPKC_PFL.ToString & vbTab & "mm" & vbNewLine
         sCombine = sCombine & Label_Geo3.Text & vbTab & Label_Geo_PFR1.Text & vbTab & "mm" & vbNewLine
         sCombine = sCombine & Label_Geo5.Text & vbTab & Label_Geo_WT1.Text & vbTab & "mm (" & Label_Geo_WT1_Tol.Text & " mm)" & vbNewLine
         sCombine = sCombine & Label_Geo6.Text & vbTab & Label_Geo_WL1.Text & vbTab & "mm (" & Label_Geo_WL1_Tol.Text & " mm )" & vbNewLine

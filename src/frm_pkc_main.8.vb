@@ -200,7 +200,7 @@ Partial Public Class frm_pkc_main
 
                 s_text = Label_Geo4.Text
                 .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 105)
-                s_text = Label_Geo_WL1.Text & " mm"
+                s_text = dPKC_PFL.ToString & " mm"
                 .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 105)
 
                 s_text = Label_Geo3.Text
@@ -455,6 +455,8 @@ Partial Public Class frm_pkc_main
             End If
 
         End With
+        pen.Dispose()
+        pic_pkc1.Dispose()
     End Sub
 
 #End Region

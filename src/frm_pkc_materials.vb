@@ -434,8 +434,8 @@ Skip_Next_Row:
         End Select
 
         ' The label text is the hand-off value, since Mat_Accept reads the yield strength back
-        ' from it with Val.
-        Label_Mat_ReRm.Text = dReMi0
+        ' from it with Val, which takes only a period as the decimal point.
+        Label_Mat_ReRm.Text = Replace(dReMi0.ToString, ",", ".")
         dMat_Sicherheitsbeiwert = (Val(TextBox_WS.Text))
         ' Example: 235 / 1.5 = 156.666..., rounded to 156.67.
         Label_Mat_pzul.Text = Math.Round(Val(Label_Mat_ReRm.Text) / dMat_Sicherheitsbeiwert, 2).ToString

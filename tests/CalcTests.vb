@@ -30,6 +30,10 @@ Public Class CalcTests
         Calc()
         ' dW 45, sheet 1: b 14, h 9, r1 0.5, t1 5.5; the key E335/1.5 is weaker than shaft and hub.
         AssertGrid(400, 45, 1.25, 1, 1, False, 56, 14, 9, 0.5, 5.5, 335 / 1.5, 335 / 1.5)
+        ' A pasted "1,25" counts as 1.25, not 1.
+        TypeIn(f.TextBox_Input3, "1,25")
+        Calc()
+        AssertGrid(400, 45, 1.25, 1, 1, False, 56, 14, 9, 0.5, 5.5, 335 / 1.5, 335 / 1.5)
         ' Two keys carry 0.75 each; a key at S 1 leaves each zone to its own material.
         f.RadioButton_PF2x.Checked = True
         TypeIn(f.TextBox_Input8, "1")
@@ -45,6 +49,9 @@ Public Class CalcTests
         TypeIn(f.TextBox_Input5, "30")
         Calc()
         Assert.Equal({"56", "30"}, GridRow(3))
+        ' So does a pasted "2,5" shaft safety: C45E's 370 gives 148.
+        TypeIn(f.TextBox_Input6, "2,5")
+        Assert.Equal("148", f.Label_MatWelle_pzul.Text)
     End Sub
 
     <Fact>
@@ -77,7 +84,19 @@ Public Class CalcTests
         Assert.Equal({"6", "6", "0.2", "3.5", "2.8"}, geo())
         Assert.Equal(series.Where(Function(x) x >= 14 AndAlso x <= 70).ToArray(), lengths())
         Assert.Equal("56", f.Label_Geo_PFL.Text)
-        ' dW 11: lengths 8 to 45; 56 is out of range, so the shortest is taken.
+        ' A pasted "22,5" is read as 22.5 (over 22 up to 30: b 8), not 22.
+        TypeIn(f.TextBox_Input2, "22,5")
+        Assert.Equal({"8", "7", "0.3", "4", "3.3"}, geo())
+        ' Above the table the largest diameter is written back, with the last row's geometry and
+        ' lengths, while the message keeps the focus in the field.
+        Assert.Equal({sLX_MSG(73, 1)}, TypeAndLeave(f.TextBox_Input2, "600", f.TextBox_Input2))
+        Assert.Equal({"500", "100", "50", "2.8", "31", "19.5"}, {f.TextBox_Input2.Text}.Concat(geo()))
+        Assert.Equal({280, 320, 360, 400}, lengths())
+        ' At or below the smallest diameter the geometry and the list stay cleared.
+        Assert.Equal({sLX_MSG(72, 1)}, TypeAndLeave(f.TextBox_Input2, "6", f.btn_Calc))
+        Assert.Equal({"0", "0", "0", "0", "0"}, geo())
+        Assert.Empty(lengths())
+        ' dW 11: lengths 8 to 45; the length chosen before is out of range, so the shortest is taken.
         TypeIn(f.TextBox_Input2, "11")
         Assert.Equal({"4", "4", "0.2", "2.5", "1.8"}, geo())
         Assert.Equal(series.Where(Function(x) x >= 8 AndAlso x <= 45).ToArray(), lengths())

@@ -4,6 +4,7 @@ Public Class ReportTests
     Public Sub CopyPutsInputsDescriptionAndResultsOnTheClipboard()
         Dim f = StartMain()
         TypeIn(f.TextBox_Input1, "312.5")
+        f.RadioButton_PFB.Checked = True
         Calc()
         Clipboard.Clear()
         Assert.Equal({sLX_MSG(53, 1)}, WithDialogs(Sub() f.ms_File_Copy.PerformClick()))
@@ -13,6 +14,8 @@ Public Class ReportTests
         Assert.Contains(sLX_InputLabel(1) & vbTab & "312,5" & vbTab & "Nm", lines)
         Assert.Contains(sLX_InputLabel(4), lines)
         Assert.Contains(sLX_PrintProject(8) & vbTab & f.ToolStripStatusLabel_PF.Text, lines)
+        ' Form B: the key length l is the key's 56; the shaft groove l1 is l + b.
+        Assert.Contains(sLX_GeoLabel(4) & vbTab & "56" & vbTab & "mm", lines)
         For i = 0 To 9
             Dim r = f.DataGridView1.Rows(i)
             Assert.Contains(String.Join(vbTab, r.Cells(0).Value & ":", r.Cells(1).Value, r.Cells(2).Value, r.Cells(3).Value, r.Cells(4).Value), lines)
