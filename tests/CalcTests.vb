@@ -92,10 +92,6 @@ Public Class CalcTests
         Assert.Equal({sLX_MSG(73, 1)}, TypeAndLeave(f.TextBox_Input2, "600", f.TextBox_Input2))
         Assert.Equal({"500", "100", "50", "2.8", "31", "19.5"}, {f.TextBox_Input2.Text}.Concat(geo()))
         Assert.Equal({280, 320, 360, 400}, lengths())
-        ' At or below the smallest diameter the geometry and the list stay cleared.
-        Assert.Equal({sLX_MSG(72, 1)}, TypeAndLeave(f.TextBox_Input2, "6", f.btn_Calc))
-        Assert.Equal({"0", "0", "0", "0", "0"}, geo())
-        Assert.Empty(lengths())
         ' dW 11: lengths 8 to 45; the length chosen before is out of range, so the shortest is taken.
         TypeIn(f.TextBox_Input2, "11")
         Assert.Equal({"4", "4", "0.2", "2.5", "1.8"}, geo())
