@@ -1,4 +1,4 @@
-' Project description, new project, activation, order form, info (jobs 5, 6, 15, 16, 17).
+' Project description, new project, activation, order form, info.
 Public Class DialogTests
 
     <Fact>

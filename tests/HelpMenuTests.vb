@@ -1,4 +1,4 @@
-' Intro, help file and licence text, material update, version check, closing (jobs 14, 18-21).
+' Intro, help file and licence text, material update, version check, closing.
 Public Class HelpMenuTests
 
     <Fact>

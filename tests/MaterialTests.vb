@@ -1,4 +1,4 @@
-' Materials dialog for the shaft, the hub and key buttons in the trial, the info center (jobs 12, 13).
+' Materials dialog for the shaft, the hub and key buttons in the trial, the info center.
 Public Class MaterialTests
 
     Private Shared Sub PickRow(m As frm_pkc_materials, iRow As Integer)

@@ -1,4 +1,4 @@
-' Settings dialog: live language switch, Cancel, Apply into pkc.ini and back at restart (job 11).
+' Settings dialog: live language switch, Cancel, Apply into pkc.ini and back at restart.
 Public Class SettingsTests
 
     Private Shared sLive As String

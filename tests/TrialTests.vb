@@ -1,4 +1,4 @@
-' The 30-day trial: expiry, a stamp in the future, days left (job 22).
+' The 30-day trial: expiry, a stamp in the future, days left.
 Public Class TrialTests
 
     ' Closes the program, writes the trial stamp (row "version:") and a later run, starts again.
