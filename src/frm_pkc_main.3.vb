@@ -677,16 +677,13 @@ Partial Public Class frm_pkc_main
     ''' </summary>
     Private Sub CheckBox_L2_free_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox_L2_free.CheckedChanged
 
-        Dim bNewSet As Boolean = True
-
         Select Case bSet_L2_Auto
             Case Is = False
                 TextBox_Input5.Enabled = False
-                Dim MyColor As Color = Color.FromArgb(224, 224, 224)
-                TextBox_Input5.BackColor = MyColor
+                TextBox_Input5.BackColor = Color.FromArgb(224, 224, 224)
                 bSet_L2_Auto = True
                 Call PF_GeoShow()
-            Case Is = bNewSet
+            Case Is = True
                 TextBox_Input5.Enabled = True
                 TextBox_Input5.BackColor = Color.WhiteSmoke
 

@@ -69,8 +69,7 @@ Partial Public Class frm_pkc_main
                 TextBox_Input5.Text = sInput(10)
             Case True
                 TextBox_Input5.Enabled = False
-                Dim gridColor As Color = Color.FromArgb(224, 224, 224)
-                TextBox_Input5.BackColor = gridColor
+                TextBox_Input5.BackColor = Color.FromArgb(224, 224, 224)
                 bSet_L2_Auto = True
                 PF_GeoShow()
         End Select
@@ -402,7 +401,7 @@ Partial Public Class frm_pkc_main
             .Items.Clear()
             ' nur bis zur nächsthöheren Bereichstufe anbieten  --> vermeidung der Mehrfachnennung einer PFL
             For iPoint = iPFL_Old To iPFL_New
-                .Items.Add(dPFL_Field(iPoint, 1)).ToString()
+                .Items.Add(dPFL_Field(iPoint, 1))
                 ' Records whether the previous length lies inside the new range. If it does, a
                 ' change of diameter keeps the user's length; otherwise the shortest length of the
                 ' range is selected.

@@ -119,15 +119,15 @@ Partial Public Class frm_pkc_main
         ' switches to LightSteelBlue.
         DataGridView1.DefaultCellStyle.SelectionBackColor = Color.FromArgb(224, 224, 224)
 
-        Dim withTypeE2 As New DataGridViewCellStyle()
-        withTypeE2.BackColor = Color.Red
+        Dim styleRed As New DataGridViewCellStyle()
+        styleRed.BackColor = Color.Red
         ' The selection colour matches the back colour so a selected warning cell keeps its
         ' colour.
-        withTypeE2.SelectionBackColor = Color.Red
+        styleRed.SelectionBackColor = Color.Red
 
-        Dim withTypeW1 As New DataGridViewCellStyle()
-        withTypeW1.BackColor = Color.Gold
-        withTypeW1.SelectionBackColor = Color.Gold
+        Dim styleGold As New DataGridViewCellStyle()
+        styleGold.BackColor = Color.Gold
+        styleGold.SelectionBackColor = Color.Gold
 
 
         With DataGridView1
@@ -300,18 +300,18 @@ Partial Public Class frm_pkc_main
             ' Below 1 is red, 1 up to under 1.1 is gold, and 1.1 or more stays plain.
             If dPKC_SW < 1 Then
                 .Item(1, 2).Selected = True
-                .Item(1, 2).Style = withTypeE2
+                .Item(1, 2).Style = styleRed
             ElseIf dPKC_SW < 1.1 Then
                 .Item(1, 2).Selected = True
-                .Item(1, 2).Style = withTypeW1
+                .Item(1, 2).Style = styleGold
             End If
 
             If dPKC_SN < 1 Then
                 .Item(3, 2).Selected = True
-                .Item(3, 2).Style = withTypeE2
+                .Item(3, 2).Style = styleRed
             ElseIf dPKC_SN < 1.1 Then
                 .Item(3, 2).Selected = True
-                .Item(3, 2).Style = withTypeW1
+                .Item(3, 2).Style = styleGold
             End If
 
         End With
@@ -374,7 +374,7 @@ Partial Public Class frm_pkc_main
         sZwText = Label_Geo_WL1.Text
         ' Text width is estimated at 7 pixels per character, so the value is centred on x = 103
         ' and the tolerance follows just after it.
-        iLenString = Int(Len(sZwText) * 7)
+        iLenString = Len(sZwText) * 7
         ' Positionierung:
         iPosX = 103 - Int(iLenString / 2)
         iPosY = 102
@@ -383,12 +383,12 @@ Partial Public Class frm_pkc_main
         ' ###################################
         ' - oben links Welle Tolleranz Wellendurchmesser
         sZwText = Label_Geo_WL1_Tol.Text
-        gMain.DrawString(sZwText, fntTol, Brushes.Blue, iPosX + Int(iLenString) + 1, iPosY - 1)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, iPosX + iLenString + 1, iPosY - 1)
 
         ' ###################################
         ' - oben links Welle - Abstand Wellenmitte Nasenoberseite
         sZwText = Label_Geo_WT1.Text
-        iLenString = Int(Len(sZwText) * 7)
+        iLenString = Len(sZwText) * 7
         ' Positionierung:
         iPosX = 253
         iPosY = 102
@@ -397,12 +397,12 @@ Partial Public Class frm_pkc_main
         ' ###################################
         ' - oben links Welle Tolleranz Abstand Wellenmitte Nasenoberseite
         sZwText = Label_Geo_WT1_Tol.Text
-        gMain.DrawString(sZwText, fntTol, Brushes.Blue, iPosX + Int(iLenString) + 1, iPosY - 1)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, iPosX + iLenString + 1, iPosY - 1)
 
         ' ###################################
         ' - unten links Nabe Abstand Nabenmitte Nasenoberseite
-        sZwText = CDec(dPKC_dW + dPKC_NT2).ToString
-        iLenString = Int(Len(sZwText) * 7)
+        sZwText = (dPKC_dW + dPKC_NT2).ToString
+        iLenString = Len(sZwText) * 7
         ' Positionierung:
         iPosX = 165
         iPosY = 226
@@ -411,7 +411,7 @@ Partial Public Class frm_pkc_main
         ' ###################################
         ' - unten links Nabe Tolleranz Nabendurchmesser
         sZwText = Label_Geo_NT2_Tol.Text
-        gMain.DrawString(sZwText, fntTol, Brushes.Blue, iPosX + Int(iLenString) + 1, iPosY - 1)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, iPosX + iLenString + 1, iPosY - 1)
 
         ' From here on, the origin is the bottom-right corner and everything is turned 180°.
         ' Combined with vertical text, the labels run bottom to top, and iPosX serves as the
@@ -423,7 +423,7 @@ Partial Public Class frm_pkc_main
         ' ###################################
         ' - unten rechts Nabe Nasenlänge - PFB Stichmass
         sZwText = Label_Geo_PFB.Text
-        iLenString = Int(Len(sZwText) * 7)
+        iLenString = Len(sZwText) * 7
         'Positionierung
         iPosX = 198
         gMain.DrawString(sZwText, fntDim, Brushes.Blue, 26, iPosX, myFormat)
@@ -433,13 +433,13 @@ Partial Public Class frm_pkc_main
         sZwText = "P9"
         ' The smaller index sits 3 pixels further in and starts 2 pixels past the estimated end of
         ' the dimension.
-        gMain.DrawString(sZwText, fntTol, Brushes.Blue, 29, iPosX + Int(iLenString) + 2, myFormat)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, 29, iPosX + iLenString + 2, myFormat)
 
 
         ' ######################
         ' - unten rechts Nabe Nasenlänge - PFB Stichmass
         sZwText = Label_Geo_PFB.Text
-        iLenString = Int(Len(sZwText) * 7)
+        iLenString = Len(sZwText) * 7
         'Positionierung
         iPosX = 83
         gMain.DrawString(sZwText, fntDim, Brushes.Blue, 108, iPosX, myFormat)
@@ -447,7 +447,7 @@ Partial Public Class frm_pkc_main
         ' ###################################
         ' - unten rechts Nabe  - PFB Index
         sZwText = "P9"
-        gMain.DrawString(sZwText, fntTol, Brushes.Blue, 111, iPosX + Int(iLenString) + 2, myFormat)
+        gMain.DrawString(sZwText, fntTol, Brushes.Blue, 111, iPosX + iLenString + 2, myFormat)
 
         gMain.Dispose()
         fntText.Dispose() : fntDim.Dispose() : fntTol.Dispose() : myFormat.Dispose()
@@ -464,8 +464,6 @@ Partial Public Class frm_pkc_main
         Dim bmpMain As Bitmap
         Dim bmp As Bitmap
         Dim gMain As Graphics
-        Dim myFormat As StringFormat = New StringFormat
-        myFormat.FormatFlags = System.Drawing.StringFormatFlags.DirectionVertical
 
         bmpMain = New System.Drawing.Bitmap(PictureBox_Dim.Width, PictureBox_Dim.Height, Imaging.PixelFormat.Format32bppArgb) 'buildup output bitmap
         gMain = Graphics.FromImage(bmpMain)
@@ -482,7 +480,7 @@ Partial Public Class frm_pkc_main
         Dim fntText As New Font("Microsoft Sans Serif", 8.25)
         gMain.DrawString(sZwText, fntText, Brushes.Black, 4, 5)
         gMain.Dispose()
-        fntText.Dispose() : myFormat.Dispose()
+        fntText.Dispose()
 
         If PictureBox_Forces.Image IsNot Nothing Then PictureBox_Forces.Image.Dispose()
         PictureBox_Forces.Image = bmpMain

@@ -186,48 +186,48 @@ Partial Public Class frm_pkc_main
             .DrawLine(Pens.Black, e.MarginBounds.Left + e.MarginBounds.Width - PictureBox_Dim.Width - 9, e.MarginBounds.Top + i_y + 58, e.MarginBounds.Left + e.MarginBounds.Width, e.MarginBounds.Top + i_y + 58)
             .DrawLine(Pens.Black, e.MarginBounds.Left + e.MarginBounds.Width - PictureBox_Dim.Width - 9, e.MarginBounds.Top + i_y + 58, e.MarginBounds.Left + e.MarginBounds.Width - PictureBox_Dim.Width - 9, e.MarginBounds.Top + PictureBox_Dim.Height + i_y + 58 + 7)
 
-            Using Label_Geo As New Font("Arial", 9, FontStyle.Regular)
+            Using FontGeo As New Font("Arial", 9, FontStyle.Regular)
                 ' Rows are spaced 15 apart, with gaps at +135 and +195 that group the rows.
                 s_text = Label_Geo1.Text
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 75)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 75)
                 s_text = Label_Geo_PFB.Text & " mm"
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 75)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 75)
 
                 s_text = Label_Geo2.Text
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 90)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 90)
                 s_text = Label_Geo_PFH.Text & " mm"
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 90)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 90)
 
                 s_text = Label_Geo4.Text
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 105)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 105)
                 s_text = dPKC_PFL.ToString & " mm"
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 105)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 105)
 
                 s_text = Label_Geo3.Text
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 120)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 120)
                 s_text = Label_Geo_PFR1.Text & " mm"
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 120)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 120)
 
                 s_text = Label_Geo5.Text
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 165)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 165)
                 ' The tolerance follows the nominal value in brackets.
                 s_text = Label_Geo_WT1.Text & " mm (" & Label_Geo_WT1_Tol.Text & " mm)"
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 165)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 165)
 
                 s_text = Label_Geo6.Text
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 180)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 180)
                 s_text = Label_Geo_WL1.Text & " mm (" & Label_Geo_WL1_Tol.Text & " mm )"
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 180)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 180)
 
                 s_text = Label_Geo7.Text
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 225)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 225)
                 s_text = Label_Geo_NT2.Text & " mm (" & Label_Geo_NT2_Tol.Text & " mm)"
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 225)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 225)
 
                 s_text = Label_Geo8.Text
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 240)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 10, e.MarginBounds.Top + i_y + 240)
                 s_text = TextBox_Input5.Text & " mm"
-                .DrawString(s_text, Label_Geo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 240)
+                .DrawString(s_text, FontGeo, Brushes.Black, e.MarginBounds.Left + 200, e.MarginBounds.Top + i_y + 240)
             End Using
 
 
@@ -429,10 +429,6 @@ Partial Public Class frm_pkc_main
             End Using
 
             ' shareware note
-            Select Case iSeite
-                Case 1
-            End Select
-
             ' The notice is repeated four times, 260 apart, at Top + 100, 360, 620 and 880.
             If bShareware Then
                 Using FontShareware As New Font("Arial", 26, FontStyle.Bold)

@@ -250,9 +250,6 @@ Partial Public Class frm_pkc_main
 
     Public Sub UpdateCheck()
 
-        Dim wClient As New System.Net.WebClient
-        Dim answer As String = ""
-
         WebBrowser1.Navigate("https://www.calcsoft.example/version/pkc.php?v=" & sVC_Content)
 
     End Sub
