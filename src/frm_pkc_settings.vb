@@ -80,7 +80,6 @@ Public Class frm_pkc_settings
 
     'Blockieren des Tastendrucks in der Combobox Sprache:
     Private Sub ComboBox_Language_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBox_Language.KeyPress
-        Dim c As Integer = Asc(e.KeyChar)
         ' Swallows every typed character, so the language can only be picked from the list and
         ' SelectedItem stays one of the two entries.
         e.Handled = True

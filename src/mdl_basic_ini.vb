@@ -1,6 +1,6 @@
 Module mdl_basic_ini
 
-    Public sXXX_Version As String
+    Public sIni_Version As String
     Public sSerialNoIni As String
     Public sTStamp As String
 
@@ -36,7 +36,7 @@ Module mdl_basic_ini
 
         DB_Load(sFName, vbTab)
 
-        sXXX_Version = sDB_Field(0, 1)
+        sIni_Version = sDB_Field(0, 1)
         sSerialNoIni = sDB_Field(1, 1)
         sTStamp = sDB_Field(2, 1)
 
@@ -84,8 +84,6 @@ Module mdl_basic_ini
 
     Public Sub Ini_Save(ByVal sFName As String)
 
-        Dim True_False As Boolean = True
-
         sDB_Field(0, 0) = "pkc-version:" : sDB_Field(0, 1) = Application.ProductVersion
         sDB_Field(1, 0) = "serial-no.:" : sDB_Field(1, 1) = sSerialNoIni
         sDB_Field(2, 0) = "version:" : sDB_Field(2, 1) = sTStamp
@@ -95,7 +93,7 @@ Module mdl_basic_ini
 
         Select Case bSetAutoUpdateCheck
             Case False : sDB_Field(5, 1) = "0"
-            Case True_False : sDB_Field(5, 1) = "1"
+            Case True : sDB_Field(5, 1) = "1"
         End Select
 
         sDB_Field(6, 0) = "price:" : sDB_Field(6, 1) = sVC_Price
@@ -128,7 +126,7 @@ Module mdl_basic_ini
         sDB_Field(79, 0) = "loadlast:"
         Select Case bLoadLast
             Case False : sDB_Field(79, 1) = "0"
-            Case True_False : sDB_Field(79, 1) = "1"
+            Case True : sDB_Field(79, 1) = "1"
         End Select
 
 
@@ -510,7 +508,7 @@ NextPass_RegKeyCheck:
 
         iLine = 0
         iAnz = 0
-        Dim num As Integer
+        Dim iIndex As Integer
 
         If Mid(sLX(iLine, 0), 1) = "[[[General]]]" Then iAnz = CInt(Val(sLX(iLine, 1)))
 
@@ -553,8 +551,8 @@ NextPass_RegKeyCheck:
 
         For i = 1 To iAnz
             iLine = iLine + 1
-            num = CInt(Val(sLX(iLine, 0)))
-            sLX_Main_MenuBar(num) = sLX(iLine, 1)
+            iIndex = CInt(Val(sLX(iLine, 0)))
+            sLX_Main_MenuBar(iIndex) = sLX(iLine, 1)
         Next
 
         iLine = iLine + 1
@@ -627,8 +625,8 @@ NextPass_RegKeyCheck:
 
         For i = 1 To iAnz
             iLine = iLine + 1
-            num = CInt(Val(sLX(iLine, 0)))
-            sLX_Mat_MenuStrip(num) = sLX(iLine, 1)
+            iIndex = CInt(Val(sLX(iLine, 0)))
+            sLX_Mat_MenuStrip(iIndex) = sLX(iLine, 1)
         Next
 
         iLine = iLine + 1
@@ -819,7 +817,6 @@ NextPass_RegKeyCheck:
 
         Dim iLine As Integer
         Dim kSpalte As Integer
-        Dim sTemp(999, 2) As String
 
         sFName = Application.StartupPath & "\" & sLanguage & "\info_cb_" & sLanguage & ".txt"
 
@@ -837,7 +834,6 @@ NextPass_RegKeyCheck:
 
         Dim iLine As Integer
         Dim kSpalte As Integer
-        Dim sTemp(999, 2) As String
 
         sFName = Application.StartupPath & "\" & sLanguage & "\info_s_" & sLanguage & ".txt"
 
