@@ -133,8 +133,8 @@ Public Class frm_pkc_materials
 
         ' Val returns 0 for empty or non-numeric text. Both checks avoid a division by zero and
         ' leave the previous pzul text in place. Example: 355 / 1.5 = 236.67.
-        If Val(txt_UserMat4.Text) = Nothing Then Exit Sub
-        If Val(txt_UserMatS.Text) = Nothing Then Exit Sub
+        If Val(txt_UserMat4.Text) = 0 Then Exit Sub
+        If Val(txt_UserMatS.Text) = 0 Then Exit Sub
         Label_Mat_pzul_User.Text = Math.Round((Val(txt_UserMat4.Text) / Val(txt_UserMatS.Text)), 2).ToString
 
     End Sub
@@ -183,7 +183,7 @@ Public Class frm_pkc_materials
             .RowCount = 1
             ' Setting the column count to zero drops all columns and with them all rows, so the
             ' grid is rebuilt from scratch on each call.
-            .ColumnCount = Nothing 'Lösche Spalten
+            .ColumnCount = 0 'Lösche Spalten
 
             'Spalten einfügen (Column Name, Column Header)
             'Spalte 0 - Datenbank-Index
@@ -268,14 +268,14 @@ Public Class frm_pkc_materials
 
                 ' Records whose column 1 evaluates to 0, including empty or non-numeric text, are
                 ' left out of the grid.
-                If Val(sMat(j, 1)) = Nothing Then 'sMat(j,1) => Material-ID lesen
+                If Val(sMat(j, 1)) = 0 Then 'sMat(j,1) => Material-ID lesen
                     '   Diesen Datensatz überspringen und ignorieren
                     GoTo Skip_Next_Row
                 End If
 
                 ' With the favourites filter on, a record is shown only if its flag evaluates to
                 ' something other than 0.
-                If bShowFavsOnly = True And Val(sMatFav(j, 1)) = Nothing Then
+                If bShowFavsOnly = True And Val(sMatFav(j, 1)) = 0 Then
                     'Werkstoffe werden auf Basis der Favoritenkennung gefiltert
                     '   Wenn nur Favoriten angezeigt werden und die Favoritenkennung
                     '   im Datensatz nicht gesetzt ist,
@@ -352,15 +352,13 @@ Skip_Next_Row:
         ' handler does not run on half-built grid content.
         If bFillMode = True Then Exit Sub 'Ereignis sperren
 
-        Dim SelectedRow As Integer
         Dim SelectedIndex As Integer
         Dim i As Integer
 
         SelectedIndex = -1
-        For i = Nothing To DataGridView_Mat.RowCount - 1
+        For i = 0 To DataGridView_Mat.RowCount - 1
             If DataGridView_Mat.Rows(i).Selected = True Then
-                SelectedRow = i
-                SelectedIndex = SelectedRow
+                SelectedIndex = i
                 Exit For
             End If
         Next i
@@ -422,7 +420,7 @@ Skip_Next_Row:
                 ' Zero here means no range matched, either because the thickness is 250 or more or
                 ' because every matching entry was "-" or 0. The mean of the first two entries is
                 ' then truncated by Int. Example: (355 + 340) / 2 = 347.5 gives 347.
-                If dReMi0 = Nothing Then
+                If dReMi0 = 0 Then
                     dReMi0 = Int((dReMi(0) + dReMi(1)) / 2)
                 End If
 
@@ -629,7 +627,7 @@ Skip_Next_Row:
                 dMat_Re_Rm_Welle = Val(txt_UserMat4.Text)
                 dMat_S_Welle = Val(txt_UserMatS.Text)
                 ' Index 0 marks a material with no database record.
-                iMat_Index_Welle = Nothing 'Keine Datenbankverknüpfung - Benutzerdefinierter Werkstoff
+                iMat_Index_Welle = 0 'Keine Datenbankverknüpfung - Benutzerdefinierter Werkstoff
             Case 2 'Werkstoffauswahl Nabe
                 sUserMat_Nabe(1) = txt_UserMat1.Text
                 sUserMat_Nabe(2) = txt_UserMat2.Text
@@ -637,7 +635,7 @@ Skip_Next_Row:
                 sUserMat_Nabe(4) = txt_UserMat4.Text
                 dMat_Re_Rm_Nabe = Val(txt_UserMat4.Text)
                 dMat_S_Nabe = Val(txt_UserMatS.Text)
-                iMat_Index_Nabe = Nothing 'Keine Datenbankverknüpfung - Benutzerdefinierter Werkstoff
+                iMat_Index_Nabe = 0 'Keine Datenbankverknüpfung - Benutzerdefinierter Werkstoff
 
             Case 3 'Werkstoffauswahl Pressfügestelle
                 sUserMat_PF(1) = txt_UserMat1.Text
@@ -646,7 +644,7 @@ Skip_Next_Row:
                 sUserMat_PF(4) = txt_UserMat4.Text
                 dMat_Re_Rm_PF = Val(txt_UserMat4.Text)
                 dMat_S_PF = Val(txt_UserMatS.Text)
-                iMat_Index_PF = Nothing 'Keine Datenbankverknüpfung - Benutzerdefinierter Werkstoff
+                iMat_Index_PF = 0 'Keine Datenbankverknüpfung - Benutzerdefinierter Werkstoff
 
         End Select
 
@@ -713,7 +711,7 @@ Skip_Next_Row:
 
     Private Sub Edit_FavFlag()
         ' An empty or non-numeric flag counts as not a favourite and becomes "1".
-        If Val(sMatFav(iDBIndex, 1)) = Nothing Then
+        If Val(sMatFav(iDBIndex, 1)) = 0 Then
             sMatFav(iDBIndex, 1) = "1"
         Else
             sMatFav(iDBIndex, 1) = "0"
@@ -792,7 +790,7 @@ Skip_Next_Row:
     ''' </summary>
     Private Sub TextBox_WS_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox_WS.KeyUp
         'Enter-Taste
-        If Val(TextBox_WS.Text) = Nothing Then Exit Sub
+        If Val(TextBox_WS.Text) = 0 Then Exit Sub
         Label_Mat_pzul.Text = Math.Round(Val(Label_Mat_ReRm.Text) / Val(TextBox_WS.Text), 2).ToString
     End Sub
 
@@ -805,7 +803,7 @@ Skip_Next_Row:
 
         With TextBox_WS
             'Prüfe auf Fehleingabe und korrigiere
-            If Len(.Text) = Nothing Or Val(.Text) = Nothing Then
+            If Len(.Text) = 0 Or Val(.Text) = 0 Then
                 .Text = "0"
             ElseIf Mid$(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -849,11 +847,11 @@ Skip_Next_Row:
     ''' </summary>
     Private Sub Input_Check_User()
         'Error Handling
-        Dim iError As Integer = Nothing
+        Dim iError As Integer
 
         If Val(txt_UserMatS.Text) < 1 Then
             iError = 1
-        ElseIf Val(txt_UserMat4.Text) = Nothing Then
+        ElseIf Val(txt_UserMat4.Text) = 0 Then
             iError = 2
         Else
             Exit Sub
@@ -999,8 +997,8 @@ Skip_Next_Row:
     ''' </summary>
     Private Sub txt_UserMat4_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_UserMat4.KeyUp
         'Enter-Taste
-        If Val(txt_UserMat4.Text) = Nothing Then Exit Sub
-        If Val(txt_UserMatS.Text) = Nothing Then Exit Sub
+        If Val(txt_UserMat4.Text) = 0 Then Exit Sub
+        If Val(txt_UserMatS.Text) = 0 Then Exit Sub
         Label_Mat_pzul_User.Text = Math.Round((Val(txt_UserMat4.Text) / Val(txt_UserMatS.Text)), 2).ToString
 
     End Sub
@@ -1010,7 +1008,7 @@ Skip_Next_Row:
 
         With txt_UserMat4
             'Prüfe auf Fehleingabe und korrigiere
-            If Len(.Text) = Nothing Or Val(.Text) = Nothing Then
+            If Len(.Text) = 0 Or Val(.Text) = 0 Then
                 .Text = "0"
             ElseIf Mid$(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -1063,8 +1061,8 @@ Skip_Next_Row:
 
     Private Sub txt_UserMatS_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt_UserMatS.KeyUp
         'Enter-Taste
-        If Val(txt_UserMat4.Text) = Nothing Then Exit Sub
-        If Val(txt_UserMatS.Text) = Nothing Then Exit Sub
+        If Val(txt_UserMat4.Text) = 0 Then Exit Sub
+        If Val(txt_UserMatS.Text) = 0 Then Exit Sub
         Label_Mat_pzul_User.Text = Math.Round((Val(txt_UserMat4.Text) / Val(txt_UserMatS.Text)), 2).ToString
 
     End Sub
@@ -1074,7 +1072,7 @@ Skip_Next_Row:
 
         With txt_UserMatS
             'Prüfe auf Fehleingabe und korrigiere
-            If Len(.Text) = Nothing Or Val(.Text) = Nothing Then
+            If Len(.Text) = 0 Or Val(.Text) = 0 Then
                 .Text = "0"
             ElseIf Mid$(.Text, 1, 1) = "." Then
                 .Text = "0" & .Text
@@ -1135,7 +1133,7 @@ Skip_Next_Row:
                 'Sicherheitsbeiwert übernehmen
                 TextBox_WS.Text = Replace(frm_pkc_main.TextBox_Input6.Text, ",", ".")
                 '   Zeilen in DataGridView_Mat durchlaufen und Zeile suchen
-                For i = Nothing To DataGridView_Mat.RowCount
+                For i = 0 To DataGridView_Mat.RowCount
                     If Val(sMat(i, 0)) = iMat_Index_Welle - 1 Then
                         Hpos = i
                         Exit For
@@ -1146,7 +1144,7 @@ Skip_Next_Row:
                 'Sicherheitsbeiwert übernehmen
                 TextBox_WS.Text = Replace(frm_pkc_main.TextBox_Input7.Text, ",", ".")
                 '   Zeilen in DataGridView_Mat durchlaufen und Zeile suchen
-                For j = Nothing To DataGridView_Mat.RowCount
+                For j = 0 To DataGridView_Mat.RowCount
                     If Val(sMat(j, 0)) = iMat_Index_Nabe - 1 Then
                         Hpos = j
                         Exit For
@@ -1157,7 +1155,7 @@ Skip_Next_Row:
                 'Sicherheitsbeiwert übernehmen
                 TextBox_WS.Text = Replace(frm_pkc_main.TextBox_Input8.Text, ",", ".")
                 '   Zeilen in DataGridView_Mat durchlaufen und Zeile suchen
-                For m = Nothing To DataGridView_Mat.RowCount
+                For m = 0 To DataGridView_Mat.RowCount
                     If Val(sMat(m, 0)) = iMat_Index_PF - 1 Then
                         Hpos = m
                         Exit For
@@ -1171,7 +1169,7 @@ Skip_Next_Row:
         iDBIndexLeft = 1
         ' This counts the records before iDBIndex whose column 1 is 1, turning the database
         ' position into a 1-based grid row; hence the minus 1 below.
-        For HpostionDB = Nothing To iDBIndex - 1
+        For HpostionDB = 0 To iDBIndex - 1
             If Val(sMat(HpostionDB, 1)) = 1 Then iDBIndexLeft = iDBIndexLeft + 1
         Next
 
