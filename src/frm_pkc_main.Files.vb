@@ -174,14 +174,12 @@ Partial Public Class frm_pkc_main
     Public Sub PKC_FastSave()
         If bExpired = True Then Exit Sub
 
-        ' If the input check reports an error, nothing is calculated or written.
-        Input_Check()
+        ' Berechnung runs the input check; if it reports an error, nothing is written.
+        Berechnung()
         If iPKC_ErrNr > 0 Then Exit Sub
 
         ' Falls dia default.pkc.
         If Len(sPKC_FileNameFull) < 7 Then PKC_SaveFileDialog()
-
-        Berechnung()
 
         PKC_Save(sPKC_FileNameFull)
     End Sub
