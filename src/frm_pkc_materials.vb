@@ -177,10 +177,10 @@ Public Class frm_pkc_materials
         'DataGridView_Mat - Datagrid leeren, Spalten erstellen und füllen
 
         With DataGridView_Mat
-            ' Mono's grid fails to drop the columns while a current cell is set (second opening,
-            ' search, favourites), so the current cell is cleared first.
-            .CurrentCell = Nothing
             .RowCount = 1
+            ' Mono's grid fails to drop the columns while a current cell is set (second opening,
+            ' search, favourites; on an empty grid RowCount = 1 makes one), so it is cleared here.
+            .CurrentCell = Nothing
             ' Setting the column count to zero drops all columns and with them all rows, so the
             ' grid is rebuilt from scratch on each call.
             .ColumnCount = 0 'Lösche Spalten

@@ -67,6 +67,9 @@ Public Class MaterialTests
             Sub(m)
                 Dim g = m.DataGridView_Mat
                 counts.Add(g.Rows.Count)
+                m.ts_TextBox_Find.Text = "xyz"
+                m.ts_Find.PerformClick()
+                counts.Add(g.Rows.Count)
                 m.ts_TextBox_Find.Text = " s 355 "
                 m.ts_Find.PerformClick()
                 counts.Add(g.Rows.Count)
@@ -82,9 +85,9 @@ Public Class MaterialTests
                 counts.Add(g.Rows.Count)
                 m.btn_Exit.PerformClick()
             End Sub))
-        ' all 15; the search finds S355J2; 3 favourites; 42CrMo4 added makes 4; E335 removed while
-        ' only favourites are shown leaves 3
-        Assert.Equal({15, 1, 3, 4, 3}, counts)
+        ' all 15; a search with no hit empties the list; the next search finds S355J2; 3 favourites;
+        ' 42CrMo4 added makes 4; E335 removed while only favourites are shown leaves 3
+        Assert.Equal({15, 0, 1, 3, 4, 3}, counts)
         Dim sFav = IO.File.ReadAllLines(sAppDataFolder & "\matfav.rdb")
         Assert.Equal({"1" & vbTab & "1", "5" & vbTab & "0", "8" & vbTab & "1", "9" & vbTab & "1"}, {sFav(0), sFav(4), sFav(7), sFav(8)})
     End Sub
